@@ -21,9 +21,9 @@ Partial Class pingDBEdit
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(pingDBEdit))
-        Me.PingDataSet = New Ping.pingDataSet
+        Me.PingDataSet = New Ping.pingdbDataSet
         Me.TblIpDataBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TblIpDataTableAdapter = New Ping.pingDataSetTableAdapters.tblIpDataTableAdapter
+        Me.TblIpDataTableAdapter = New Ping.pingdbDataSetTableAdapters.tblIpDataTableAdapter
         Me.TblIpDataBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton
@@ -42,7 +42,7 @@ Partial Class pingDBEdit
         '
         'PingDataSet
         '
-        Me.PingDataSet.DataSetName = "pingDataSet"
+        Me.PingDataSet.DataSetName = "pingdbDataSet"
         Me.PingDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'TblIpDataBindingSource
@@ -164,9 +164,9 @@ Partial Class pingDBEdit
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents PingDataSet As Ping.pingDataSet
+    Friend WithEvents PingDataSet As Ping.pingdbDataSet
     Friend WithEvents TblIpDataBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TblIpDataTableAdapter As Ping.pingDataSetTableAdapters.tblIpDataTableAdapter
+    Friend WithEvents TblIpDataTableAdapter As Ping.pingdbDataSetTableAdapters.tblIpDataTableAdapter
     Friend WithEvents TblIpDataBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton

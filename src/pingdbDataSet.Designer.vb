@@ -549,3 +549,74 @@ Public Class pingdbDataSet
         End Property
     End Class
 End Class
+
+Namespace pingdbDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and writes the table tblIpData of the database that My.Settings.pingdbConnectionString
+    '''names. The database is an SQLite file, opened through Mono.Data.Sqlite.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class tblIpDataTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Dim connection As Global.Mono.Data.Sqlite.SqliteConnection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.Ping.My.MySettings.Default.pingdbConnectionString)
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT ID, [IP-Host], Description FROM tblIpData", connection)
+            Me._adapter.InsertCommand = New Global.Mono.Data.Sqlite.SqliteCommand("INSERT INTO tblIpData ([IP-Host], Description) VALUES (@IP_Host, @Description)", connection)
+            Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@IP_Host", Global.System.Data.DbType.String, 50, "IP-Host"))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Description", Global.System.Data.DbType.String, 50, "Description"))
+            Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand("UPDATE tblIpData SET [IP-Host] = @IP_Host, Description = @Description WHERE ID = @Original_ID", connection)
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@IP_Host", Global.System.Data.DbType.String, 50, "IP-Host"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Description", Global.System.Data.DbType.String, 50, "Description"))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Original_ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
+            Me._adapter.DeleteCommand = New Global.Mono.Data.Sqlite.SqliteCommand("DELETE FROM tblIpData WHERE ID = @Original_ID", connection)
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Original_ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Fill(ByVal dataTable As pingdbDataSet.tblIpDataDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Update(ByVal dataTable As pingdbDataSet.tblIpDataDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace
