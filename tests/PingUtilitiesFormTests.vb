@@ -1,0 +1,53 @@
+Public Class PingUtilitiesFormTests
+
+    <Fact>
+    Public Sub StartShowsTheStoredAddresses()
+        Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
+        Assert.Equal(2, form.storedIPDataGridView.Rows.Count)
+        Assert.Equal("127.0.0.1", form.storedIPDataGridView.Item("ipColumn", 0).Value)
+        Assert.Equal("127.0.0.2", form.storedIPDataGridView.Item("ipColumn", 1).Value)
+    End Sub
+
+    <Fact>
+    Public Sub SinglePingReportsEachTryAndTurnsTheBoxGreen()
+        Dim form As pingUtilitiesForm = OpenMainForm()
+        form.singleIPTextBox.Text = "127.0.0.1"
+        form.singleIPPingButton.PerformClick()
+        Assert.Equal(My.Settings.singleIPResendNumber + 1, CountOf(form.txtSinglePingStatus.Text, "Status = Success"))
+        Assert.Equal(Color.Green, form.singleIPTextBox.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheResultsAndResetsTheColours()
+        Dim form As pingUtilitiesForm = OpenMainForm()
+        form.singleIPTextBox.Text = "127.0.0.1"
+        form.singleIPPingButton.PerformClick()
+        form.singleIPClearButton.PerformClick()
+        Assert.Equal("", form.singleIPTextBox.Text)
+        Assert.Equal("", form.txtSinglePingStatus.Text)
+        Assert.Equal(Color.White, form.singleIPTextBox.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub PingAllColoursEachStoredAddressAndWritesItsStatus()
+        Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
+        form.mainTabControl.SelectedTab = form.TabPage4
+        form.storedIPPingButton.PerformClick()
+        WaitFor(Function() CountOf(form.txtStoredPingStatus.Text, "Status = Success") = 2)
+        Assert.Equal(2, CountOf(form.txtStoredPingStatus.Text, "Status = Success"))
+        Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 0).Style.BackColor)
+        Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 1).Style.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub RightClickNamesTheHostAndResendColoursIt()
+        Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
+        form.mainTabControl.SelectedTab = form.TabPage4
+        form.storedIPDataGridView.CurrentCell = form.storedIPDataGridView.Item("ipColumn", 1)
+        form.ipContextMenuStrip.Show(form.storedIPDataGridView, New Point(5, 30))
+        Assert.Equal("Host = " & Net.Dns.GetHostEntry("127.0.0.2").HostName, form.InfoToolStripMenuItem.Text)
+        form.ResendToolStripMenuItem.PerformClick()
+        Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 1).Style.BackColor)
+    End Sub
+
+End Class

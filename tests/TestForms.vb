@@ -1,0 +1,47 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program's forms on the database file in the tests' own output folder, filled by
+''' each test. The test host reads no App.config, so the setting is pointed at that file here.
+''' </summary>
+Friend Module TestForms
+
+    Friend Sub StoreAddresses(ByVal ParamArray hosts As String())
+        My.Settings.Item("pingdbConnectionString") = "Data Source=|DataDirectory|/App_Data/pingdb.db"
+        Using connection As New Mono.Data.Sqlite.SqliteConnection(My.Settings.pingdbConnectionString)
+            connection.Open()
+            Using clear As New Mono.Data.Sqlite.SqliteCommand("DELETE FROM tblIpData", connection)
+                clear.ExecuteNonQuery()
+            End Using
+            For Each host As String In hosts
+                Using insert As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO tblIpData ([IP-Host], Description) VALUES (@host, @description)", connection)
+                    insert.Parameters.AddWithValue("@host", host)
+                    insert.Parameters.AddWithValue("@description", "loopback " & host)
+                    insert.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>Stores the addresses, then opens a new main form as the program does.</summary>
+    Friend Function OpenMainForm(ByVal ParamArray hosts As String()) As pingUtilitiesForm
+        StoreAddresses(hosts)
+        My.Forms.pingUtilitiesForm = Nothing
+        My.Forms.pingUtilitiesForm.Show()
+        Application.DoEvents()
+        Return My.Forms.pingUtilitiesForm
+    End Function
+
+    Friend Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim deadline As DateTime = DateTime.Now.AddSeconds(10)
+        Do Until condition() OrElse DateTime.Now > deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Friend Function CountOf(ByVal text As String, ByVal part As String) As Integer
+        Return text.Split(New String() {part}, StringSplitOptions.None).Length - 1
+    End Function
+
+End Module
