@@ -462,6 +462,8 @@ Public Class pingUtilitiesForm
             End If
             txtStoredPingStatus.Text = txtStoredPingStatus.Text & vbNewLine 'This is to give breaks on the status list for easier reading
         Next
+        ' Mono does not repaint a cell when its style changes, so the grid is repainted here.
+        storedIPDataGridView.Invalidate()
     End Sub
 
 End Class

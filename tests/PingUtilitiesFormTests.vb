@@ -32,6 +32,7 @@ Public Class PingUtilitiesFormTests
     Public Sub PingAllColoursEachStoredAddressAndWritesItsStatus()
         Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
         form.mainTabControl.SelectedTab = form.TabPage4
+        Application.DoEvents()
         form.storedIPPingButton.PerformClick()
         WaitFor(Function() CountOf(form.txtStoredPingStatus.Text, "Status = Success") = 2)
         Assert.Equal(2, CountOf(form.txtStoredPingStatus.Text, "Status = Success"))
@@ -43,6 +44,7 @@ Public Class PingUtilitiesFormTests
     Public Sub RightClickNamesTheHostAndResendColoursIt()
         Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
         form.mainTabControl.SelectedTab = form.TabPage4
+        Application.DoEvents()
         form.storedIPDataGridView.CurrentCell = form.storedIPDataGridView.Item("ipColumn", 1)
         form.ipContextMenuStrip.Show(form.storedIPDataGridView, New Point(5, 30))
         Assert.Equal("Host = " & Net.Dns.GetHostEntry("127.0.0.2").HostName, form.InfoToolStripMenuItem.Text)
