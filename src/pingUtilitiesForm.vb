@@ -423,6 +423,13 @@ Public Class pingUtilitiesForm
     End Sub
 
     Sub stored_ping_all()
+        ' Mono does not pass a control's changes from another thread to the form's thread, as
+        ' Windows does, so a change made here while the form paints can end the program. The run
+        ' is handed to the form's thread.
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf stored_ping_all))
+            Exit Sub
+        End If
         successLabel.Text = ""
         failLabel.Text = ""
         Dim storedIPPingSender As New System.Net.NetworkInformation.Ping 'This creates a ping class
