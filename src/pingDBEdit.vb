@@ -8,6 +8,10 @@ Public Class pingDBEdit
     End Sub
 
     Private Sub pingDBEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid shows the filled rows only when its new-row line is off during the Fill. The
+        ' line stays off: under Mono a row typed in it is lost or ends the program, so rows are
+        ' added with the navigator's Add button.
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.TblIpDataTableAdapter.Fill(Me.PingDataSet.tblIpData)
 
     End Sub

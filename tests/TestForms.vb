@@ -23,6 +23,21 @@ Friend Module TestForms
         End Using
     End Sub
 
+    Friend Function StoredAddresses() As List(Of String)
+        Dim hosts As New List(Of String)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection(My.Settings.pingdbConnectionString)
+            connection.Open()
+            Using query As New Mono.Data.Sqlite.SqliteCommand("SELECT [IP-Host] FROM tblIpData ORDER BY ID", connection)
+                Using reader As Mono.Data.Sqlite.SqliteDataReader = query.ExecuteReader()
+                    While reader.Read()
+                        hosts.Add(reader.GetString(0))
+                    End While
+                End Using
+            End Using
+        End Using
+        Return hosts
+    End Function
+
     ''' <summary>Stores the addresses, then opens a new main form as the program does.</summary>
     Friend Function OpenMainForm(ByVal ParamArray hosts As String()) As pingUtilitiesForm
         StoreAddresses(hosts)
@@ -31,6 +46,14 @@ Friend Module TestForms
         Application.DoEvents()
         Return My.Forms.pingUtilitiesForm
     End Function
+
+    ''' <summary>Types the text into a cell of the grid, as a user does, and leaves the cell.</summary>
+    Friend Sub TypeInCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Item(column, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.CurrentCell = grid.Item(1 - column, row)
+    End Sub
 
     Friend Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim deadline As DateTime = DateTime.Now.AddSeconds(10)
