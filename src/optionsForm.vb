@@ -1,13 +1,12 @@
 Public Class optionsForm
 
     ''' <summary>
-    ''' The resend count is saved as the combo box index, so "1" is stored as 0; load restores it
-    ''' through SelectedIndex the same way.
+    ''' The resend count is saved as the number chosen in the combo box; load shows it the same way.
     ''' </summary>
     Private Sub optionsSaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optionsSaveButton.Click
 
         'Save application settings to the settings file using the My object properties
-        My.Settings.singleIPResendNumber = Convert.ToInt32(singleIPResendComboBox.SelectedIndex)
+        My.Settings.singleIPResendNumber = Convert.ToInt32(singleIPResendComboBox.Text)
         ' An empty or non-numeric box throws here, before Save runs, so the settings file is not
         ' written.
         My.Settings.singleIPTimeout = Convert.ToInt32(singleIPTimeoutTextbox.Text)
@@ -48,7 +47,7 @@ Public Class optionsForm
 
         'Set appropriate values on controls for reading and setting setting values by user
         'This doesn't save settings to file. That is done when the Save button is clicked.
-        singleIPResendComboBox.SelectedIndex = My.Settings.singleIPResendNumber
+        singleIPResendComboBox.Text = My.Settings.singleIPResendNumber.ToString
         singleIPTimeoutTextbox.Text = My.Settings.singleIPTimeout.ToString
         multiIPTimeoutTextBox.Text = My.Settings.multiIPTimeout.ToString
         multiIPCustomIntervalTextbox.Text = (My.Settings.multiIPCustomInterval / 1000).ToString

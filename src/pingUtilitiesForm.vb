@@ -289,15 +289,11 @@ Public Class pingUtilitiesForm
             ' The bounds come from the two last octets, e.g. 10 To 20 pings eleven addresses. If
             ' the end is below the start, the loop does not run.
             For ip_range_loop As Integer = CInt(ip_one_string_four) To CInt(ip_two_string_four)
-                ' The timeout is fixed at 175 ms here, while the other tabs read their timeouts
-                ' from My.Settings.
-                ping_result = ping_IP.Send(ip_one_trimmed & ip_one_string_four.ToString, 175)
+                ping_result = ping_IP.Send(ip_one_trimmed & ip_one_string_four.ToString, My.Settings.multiIPTimeout)
                 ' The following is to display the IP's pinged in the datagrid
-                multiIPDataGridView.Rows.Add(ip_one_trimmed & ip_one_string_four.ToString)
+                range_row_index = multiIPDataGridView.Rows.Add(ip_one_trimmed & ip_one_string_four.ToString)
                 Select Case ping_result.Status
                     Case Net.NetworkInformation.IPStatus.Success
-                        ' range_row_index starts at 0, so it matches the rows added above only
-                        ' when the grid was empty or was cleared at the start.
                         With multiIPDataGridView.Item("multiIPColumn", range_row_index).Style
                             .BackColor = Color.Green
                             .ForeColor = Color.White
@@ -317,8 +313,9 @@ Public Class pingUtilitiesForm
                 ' Visual Basic converts to a number, adds 1 to and stores back as text, e.g. "10"
                 ' becomes "11".
                 ip_one_string_four += 1
-                range_row_index += 1
             Next
+            ' Mono does not repaint a cell when its style changes.
+            multiIPDataGridView.Invalidate()
         Catch ex As Exception
             'This catches an error for possible out of range numbers in the IP address
         End Try
@@ -350,19 +347,19 @@ Public Class pingUtilitiesForm
         For ip_counter As Integer = 0 To multiIPDataGridView.Rows.Count - 1
             Dim ping_reply As System.Net.NetworkInformation.PingReply = ip_responder.Send(multiIPDataGridView.Item("multiIPColumn", ip_counter).Value.ToString, My.Settings.multiIPTimeout)
             If ping_reply.Status = Net.NetworkInformation.IPStatus.Success Then 'When a positive reply is recieved
-                ' Column lookup by name is case-insensitive, so "multiIpColumn" finds
-                ' multiIPColumn.
-                With multiIPDataGridView.Item("multiIpColumn", ip_counter)
+                With multiIPDataGridView.Item("multiIPColumn", ip_counter)
                     .Style.BackColor = Color.Green
                     .Style.ForeColor = Color.White
                 End With
             Else 'A negative replyy is yeilded...
-                With multiIPDataGridView.Item("multiIpColumn", ip_counter)
+                With multiIPDataGridView.Item("multiIPColumn", ip_counter)
                     .Style.BackColor = Color.Tomato
                     .Style.ForeColor = Color.White
                 End With
             End If
         Next
+        ' Mono does not repaint a cell when its style changes.
+        multiIPDataGridView.Invalidate()
     End Sub
 
     Private Sub OnIPRangeTimedEvent(ByVal source As Object, ByVal e As System.Timers.ElapsedEventArgs)

@@ -29,6 +29,39 @@ Public Class PingUtilitiesFormTests
     End Sub
 
     <Fact>
+    Public Sub ListPingColoursEachAddedAddress()
+        Dim form As pingUtilitiesForm = OpenMainForm()
+        form.mainTabControl.SelectedTab = form.TabPage3
+        Application.DoEvents()
+        For Each address As String In New String() {"127.0.0.1", "127.0.0.2"}
+            form.multiIPTextBox.Text = address
+            form.multiIPAddButton.PerformClick()
+        Next
+        form.multiIPPingListButton.PerformClick()
+        Assert.Equal(Color.Green, form.multiIPDataGridView.Item("multiIPColumn", 0).Style.BackColor)
+        Assert.Equal(Color.Green, form.multiIPDataGridView.Item("multiIPColumn", 1).Style.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub RangePingColoursItsOwnRowsAfterAnAddedOne()
+        Dim form As pingUtilitiesForm = OpenMainForm()
+        form.mainTabControl.SelectedTab = form.TabPage3
+        Application.DoEvents()
+        form.multiIPTextBox.Text = "127.0.0.1"
+        form.multiIPAddButton.PerformClick()
+        form.multiIPPingRangeTextbox1.Text = "127.0.0.5"
+        form.multiIPPingRangeTextbox2.Text = "127.0.0.7"
+        form.multiIPPingRangeButton.PerformClick()
+        Dim grid As DataGridView = form.multiIPDataGridView
+        WaitFor(Function() grid.Rows.Count = 4 AndAlso grid.Item("multiIPColumn", 3).Style.BackColor = Color.Green)
+        Assert.Equal("127.0.0.7", grid.Item("multiIPColumn", 3).Value)
+        For row As Integer = 1 To 3
+            Assert.Equal(Color.Green, grid.Item("multiIPColumn", row).Style.BackColor)
+        Next
+        Assert.Equal(Color.Empty, grid.Item("multiIPColumn", 0).Style.BackColor)
+    End Sub
+
+    <Fact>
     Public Sub PingAllColoursEachStoredAddressAndWritesItsStatus()
         Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
         form.mainTabControl.SelectedTab = form.TabPage4
