@@ -430,8 +430,6 @@ Public Class pingUtilitiesForm
         successLabel.Text = ""
         failLabel.Text = ""
         Dim storedIPPingSender As New System.Net.NetworkInformation.Ping 'This creates a ping class
-        ' This is the same cross-thread setting as in multi_ping_range, because this method also
-        ' runs on its own thread.
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
         ' The grid is bound to the tblIpData rows that were filled at load time.
         ' AllowUserToAddRows is False, so every row holds a stored address.
