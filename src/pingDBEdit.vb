@@ -31,6 +31,23 @@ Public Class pingDBEdit
         End Try
     End Sub
 
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Attached before the navigator's handler, so it runs before the row is removed: Mono's grid
+        ' keeps a cell's editing box after its row is removed and writes that text into the row that
+        ' moves up, so the edit ends here.
+        Me.DataGridView1.EndEdit()
+    End Sub
+
+    Private Sub TblIpDataBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblIpDataBindingSource.ListChanged
+        ' Mono raises ItemAdded again when an added row is committed, and its grid adds a row each
+        ' time: once the event is over, a grid holding more rows than the data is rebuilt from it.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.BeginInvoke(New MethodInvoker(AddressOf dropRowsTheDataLacks))
+    End Sub
+
+    Private Sub dropRowsTheDataLacks()
+        If Me.DataGridView1.Rows.Count > Me.TblIpDataBindingSource.Count Then Me.TblIpDataBindingSource.ResetBindings(False)
+    End Sub
+
     Private Sub cancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelChangesButton.Click
         Me.Close()
     End Sub

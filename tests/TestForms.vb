@@ -47,6 +47,15 @@ Friend Module TestForms
         Return My.Forms.pingUtilitiesForm
     End Function
 
+    ''' <summary>Opens the stored IP editor as a user does: Tools > Options > Stored IP > Launch Stored IP Editor.</summary>
+    Friend Function OpenEditor(ByVal main As pingUtilitiesForm) As pingDBEdit
+        main.OptionsToolStripMenuItem.PerformClick()
+        Dim options As optionsForm = My.Forms.optionsForm
+        options.optionsTreeView.SelectedNode = options.optionsTreeView.Nodes("storedIPNode")
+        options.launchStoredIPEditButton.PerformClick()
+        Return My.Forms.pingDBEdit
+    End Function
+
     ''' <summary>Types the text into a cell of the grid, as a user does, and leaves the cell.</summary>
     Friend Sub TypeInCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal text As String)
         grid.CurrentCell = grid.Item(column, row)
