@@ -44,7 +44,17 @@ Public Class pingUtilitiesForm
         ' three pings.
         For repeat_single_ping_loop As Integer = 1 To (My.Settings.singleIPResendNumber + 1) 'This starts a loop to ping the IP/Host entered for the number of times specified by the user
             ' Send blocks the UI thread for up to singleIPTimeout ms on each try.
-            singlePingReply = singlePingIP.Send(singleIPTextBox.Text, My.Settings.singleIPTimeout) 'This sends the ping request to the specified IP/host
+            Try
+                singlePingReply = singlePingIP.Send(singleIPTextBox.Text, My.Settings.singleIPTimeout) 'This sends the ping request to the specified IP/host
+            Catch ex As Exception
+                ' A host name that does not resolve, or text made of spaces, is reported as a failure.
+                txtSinglePingStatus.Text = txtSinglePingStatus.Text & "Status = " & ex.GetBaseException.Message & vbNewLine
+                With singleIPTextBox
+                    .BackColor = Color.Tomato
+                    .ForeColor = Color.White
+                End With
+                Exit Sub
+            End Try
             txtSinglePingStatus.Text = txtSinglePingStatus.Text & "Try # " & repeat_single_ping_loop.ToString & " for " & singleIPTextBox.Text & vbNewLine 'This returns the results of the ping request in the Status textbox
             txtSinglePingStatus.Text = txtSinglePingStatus.Text & "Status = " & singlePingReply.Status.ToString & vbNewLine
             If singlePingReply.Status = Net.NetworkInformation.IPStatus.Success Then
@@ -53,9 +63,13 @@ Public Class pingUtilitiesForm
                     .ForeColor = Color.White
                 End With
                 Dim info As System.Net.IPHostEntry
-                ' When the lookup returns the same text the user typed, no other host name was
-                ' found, and this is reported as "(no DNS info)".
-                info = Net.Dns.GetHostEntry(singleIPTextBox.Text)
+                ' When the lookup fails or returns the same text the user typed, no other host
+                ' name was found, and this is reported as "(no DNS info)".
+                Try
+                    info = Net.Dns.GetHostEntry(singleIPTextBox.Text)
+                Catch ex As Net.Sockets.SocketException
+                    info = New Net.IPHostEntry With {.HostName = singleIPTextBox.Text}
+                End Try
                 If info.HostName.ToString = singleIPTextBox.Text Then 'This is to ensure that if a user attempts to ping a site without valid DNS information, that it is mentioned in the status report
                     txtSinglePingStatus.Text = txtSinglePingStatus.Text & "Host Name = " & info.HostName & " (no DNS info)" & vbNewLine
                 Else
@@ -65,8 +79,8 @@ Public Class pingUtilitiesForm
                     .Text = .Text & "Roundtrip Time = " & singlePingReply.RoundtripTime.ToString & "ms"
                     .Text = .Text & vbNewLine
                     ' The TTL is read only in the success branch, as it is only shown for a reply
-                    ' that succeeded.
-                    .Text = .Text & "Time To Live - " & CStr(singlePingReply.Options.Ttl)
+                    ' that succeeded. An IPv6 reply carries no options, so it has no TTL to show.
+                    .Text = .Text & "Time To Live - " & If(singlePingReply.Options Is Nothing, "N/A", CStr(singlePingReply.Options.Ttl))
                     .Text = .Text & vbNewLine
                 End With
             Else
@@ -203,17 +217,17 @@ Public Class pingUtilitiesForm
     End Sub
 
     Private Sub multiIPPingRangeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles multiIPPingRangeButton.Click
-        ' A new thread is made on every click, so the range ping does not block the form. Clicking
-        ' again while a run is in progress starts a second run on the same grid.
+        ' A new thread is made on every click, and it hands the run to the form's thread. Clicking
+        ' again while a run is in progress queues a second run on the same grid.
         Dim multiPingRange As New System.Threading.ThreadStart(AddressOf multi_ping_range)
         Dim multiPingRangeThread As New System.Threading.Thread(multiPingRange)
         multiPingRangeThread.Start()
         ' The repeat check box is hidden in the designer, so the timer starts only if it is made
         ' visible and checked.
         If multiIPRangeRepeatCheckBox.Checked = True Then
-            ' The timer is local and is never stopped or disposed here. Each Elapsed event runs
-            ' multi_ping_range on a thread-pool thread every multiIPRangeInterval ms, so a run can
-            ' overlap another one when a run lasts longer than the interval.
+            ' The timer is local and is never stopped or disposed here. Each Elapsed event calls
+            ' multi_ping_range on a thread-pool thread every multiIPRangeInterval ms, which hands
+            ' the run to the form's thread, so runs queue when a run lasts longer than the interval.
             Dim multiPingRangeTimer As New System.Timers.Timer
             AddHandler multiPingRangeTimer.Elapsed, AddressOf OnIPRangeTimedEvent
             multiPingRangeTimer.Interval = My.Settings.multiIPRangeInterval
@@ -222,17 +236,20 @@ Public Class pingUtilitiesForm
     End Sub
 
     Private Sub multi_ping_range()
+        ' This is started on a worker thread or by the timer, and the run is handed to the form's
+        ' thread, which alone may change the grid.
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf multi_ping_range))
+            Exit Sub
+        End If
         Dim range_row_index As Integer 'This keeps track of the datagrid row of each IP pinged
-        ' This runs on a worker thread and writes to form controls directly, so this line turns
-        ' off the cross-thread check that would otherwise raise InvalidOperationException under
-        ' the debugger.
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
         Try
             If My.Settings.multiPingRangeRepeatClear = True Then 'This is to clear the list with the new ping repeat if activated
                 multiIPDataGridView.Rows.Clear()
             End If
             ' An empty, unparsable or non-IPv4 address throws here or in the Substring calls
-            ' below, and the Catch at the end ends the run without a message.
+            ' below, and the Catch at the end ends the run with a message.
             Dim IP_One As System.Net.IPAddress = System.Net.IPAddress.Parse(multiIPPingRangeTextbox1.Text) 'This parses, validated by default, the user entered starting IP
             Dim ip_one_string_one As String = IP_One.ToString 'This converts the parsed IP address to a string
             Dim ip_one_string_one_count As Integer = ip_one_string_one.Length 'This creates an integer based on the length of the starting IP
@@ -318,6 +335,7 @@ Public Class pingUtilitiesForm
             multiIPDataGridView.Invalidate()
         Catch ex As Exception
             'This catches an error for possible out of range numbers in the IP address
+            MessageBox.Show("There was an issue with the range of addresses that you entered.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -375,11 +393,19 @@ Public Class pingUtilitiesForm
     'Right-click menu
 
     Private Sub ResendToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendToolStripMenuItem.Click
+        If storedIPDataGridView.CurrentCell Is Nothing Then 'No stored address is selected
+            Exit Sub
+        End If
         Dim resend_ping As New System.Net.NetworkInformation.Ping
-        ' CurrentCell.Value is an Object, which is converted to the host string at run time.
-        Dim ping_reply As System.Net.NetworkInformation.PingReply = resend_ping.Send(storedIPDataGridView.CurrentCell.Value, My.Settings.storedIPTimeout)
-        Dim get_host_info As System.Net.IPHostEntry = System.Net.Dns.GetHostEntry(storedIPDataGridView.CurrentCell.Value)
-        If ping_reply.Status = Net.NetworkInformation.IPStatus.Success Then 'This enters the below code if it detects a successful ping
+        ' CurrentCell.Value is an Object, which is converted to the host string at run time. A host
+        ' that does not resolve leaves ping_reply empty and is shown as a failure.
+        Dim ping_reply As System.Net.NetworkInformation.PingReply = Nothing
+        Try
+            ping_reply = resend_ping.Send(storedIPDataGridView.CurrentCell.Value, My.Settings.storedIPTimeout)
+            Dim get_host_info As System.Net.IPHostEntry = System.Net.Dns.GetHostEntry(storedIPDataGridView.CurrentCell.Value)
+        Catch ex As Exception
+        End Try
+        If ping_reply IsNot Nothing AndAlso ping_reply.Status = Net.NetworkInformation.IPStatus.Success Then 'This enters the below code if it detects a successful ping
             storedIPDataGridView.Enabled = False
             With storedIPDataGridView.CurrentCell
                 .Style.BackColor = Color.Green
@@ -396,8 +422,12 @@ Public Class pingUtilitiesForm
 
     Private Sub ipContextMenuStrip_Opened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ipContextMenuStrip.Opened
         'This enters information about the IP/Host in the right-click context menu
-        Dim get_selected_ip_host_info As System.Net.IPHostEntry = System.Net.Dns.GetHostEntry(storedIPDataGridView.CurrentCell.Value)
-        InfoToolStripMenuItem.Text = "Host = " & get_selected_ip_host_info.HostName.ToString
+        Try
+            Dim get_selected_ip_host_info As System.Net.IPHostEntry = System.Net.Dns.GetHostEntry(storedIPDataGridView.CurrentCell.Value)
+            InfoToolStripMenuItem.Text = "Host = " & get_selected_ip_host_info.HostName.ToString
+        Catch ex As Exception 'No address is selected, or it has no DNS information
+            InfoToolStripMenuItem.Text = "Host = (no DNS info)"
+        End Try
     End Sub
 
     'Stored Addresses Page
@@ -434,12 +464,17 @@ Public Class pingUtilitiesForm
         ' The grid is bound to the tblIpData rows that were filled at load time.
         ' AllowUserToAddRows is False, so every row holds a stored address.
         For loopCounter As Integer = 0 To storedIPDataGridView.Rows.Count - 1 'Sets the for to count the number of rows in the datagrid minus 1
-            Dim storedIpPingReply As System.Net.NetworkInformation.PingReply = storedIPPingSender.Send(storedIPDataGridView.Item("ipColumn", loopCounter).Value.ToString, My.Settings.storedIPTimeout) 'Sends a ping request to the IP in the specified cell
+            Dim storedIpPingReply As System.Net.NetworkInformation.PingReply = Nothing
+            Try
+                storedIpPingReply = storedIPPingSender.Send(storedIPDataGridView.Item("ipColumn", loopCounter).Value.ToString, My.Settings.storedIPTimeout) 'Sends a ping request to the IP in the specified cell
+            Catch ex As Exception
+                ' A host name that does not resolve leaves the reply empty and is shown as failed.
+            End Try
             ' The status box is not cleared at the start, so each Ping All click adds to the
             ' results already shown.
             txtStoredPingStatus.Text = txtStoredPingStatus.Text & storedIPDataGridView.Item("ipColumn", loopCounter).Value.ToString 'This displays the IP/Host tried
             txtStoredPingStatus.Text = txtStoredPingStatus.Text & vbNewLine 'This makes a line just below the results of each ping request
-            If storedIpPingReply.Status = Net.NetworkInformation.IPStatus.Success Then
+            If storedIpPingReply IsNot Nothing AndAlso storedIpPingReply.Status = Net.NetworkInformation.IPStatus.Success Then
                 With storedIPDataGridView.Item("ipColumn", loopCounter)
                     .Style.BackColor = Color.Green
                     .Style.ForeColor = Color.White

@@ -18,6 +18,15 @@ Public Class PingUtilitiesFormTests
     End Sub
 
     <Fact>
+    Public Sub SinglePingOfAHostThatDoesNotResolveTurnsTheBoxRed()
+        Dim form As pingUtilitiesForm = OpenMainForm()
+        form.singleIPTextBox.Text = "nosuchhost.invalid"
+        form.singleIPPingButton.PerformClick()
+        Assert.Contains("nosuchhost.invalid", form.txtSinglePingStatus.Text)
+        Assert.Equal(Color.Tomato, form.singleIPTextBox.BackColor)
+    End Sub
+
+    <Fact>
     Public Sub ClearEmptiesTheResultsAndResetsTheColours()
         Dim form As pingUtilitiesForm = OpenMainForm()
         form.singleIPTextBox.Text = "127.0.0.1"
@@ -51,9 +60,12 @@ Public Class PingUtilitiesFormTests
         form.multiIPAddButton.PerformClick()
         form.multiIPPingRangeTextbox1.Text = "127.0.0.5"
         form.multiIPPingRangeTextbox2.Text = "127.0.0.7"
-        form.multiIPPingRangeButton.PerformClick()
         Dim grid As DataGridView = form.multiIPDataGridView
+        Dim otherThreads As Integer = 0
+        AddHandler grid.RowsAdded, Sub() If grid.InvokeRequired Then otherThreads += 1
+        form.multiIPPingRangeButton.PerformClick()
         WaitFor(Function() grid.Rows.Count = 4 AndAlso grid.Item("multiIPColumn", 3).Style.BackColor = Color.Green)
+        Assert.Equal(0, otherThreads)
         Assert.Equal("127.0.0.7", grid.Item("multiIPColumn", 3).Value)
         For row As Integer = 1 To 3
             Assert.Equal(Color.Green, grid.Item("multiIPColumn", row).Style.BackColor)
@@ -74,6 +86,18 @@ Public Class PingUtilitiesFormTests
     End Sub
 
     <Fact>
+    Public Sub PingAllShowsAStoredHostThatDoesNotResolveAsFailed()
+        Dim form As pingUtilitiesForm = OpenMainForm("nosuchhost.invalid", "127.0.0.1")
+        form.mainTabControl.SelectedTab = form.TabPage4
+        Application.DoEvents()
+        form.storedIPPingButton.PerformClick()
+        WaitFor(Function() CountOf(form.txtStoredPingStatus.Text, "Status = ") = 2)
+        Assert.Equal(1, CountOf(form.txtStoredPingStatus.Text, "Status = Failed"))
+        Assert.Equal(Color.Tomato, form.storedIPDataGridView.Item("ipColumn", 0).Style.BackColor)
+        Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 1).Style.BackColor)
+    End Sub
+
+    <Fact>
     Public Sub RightClickNamesTheHostAndResendColoursIt()
         Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
         form.mainTabControl.SelectedTab = form.TabPage4
@@ -83,6 +107,19 @@ Public Class PingUtilitiesFormTests
         Assert.Equal("Host = " & Net.Dns.GetHostEntry("127.0.0.2").HostName, form.InfoToolStripMenuItem.Text)
         form.ResendToolStripMenuItem.PerformClick()
         Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 1).Style.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub RightClickOnAHostThatDoesNotResolveOrOnAnEmptyGridShowsNoDnsInfo()
+        Dim form As pingUtilitiesForm = OpenMainForm("nosuchhost.invalid")
+        form.ipContextMenuStrip.Show(form.storedIPDataGridView, New Point(5, 30))
+        Assert.Equal("Host = (no DNS info)", form.InfoToolStripMenuItem.Text)
+        form.ResendToolStripMenuItem.PerformClick()
+        Assert.Equal(Color.Tomato, form.storedIPDataGridView.Item("ipColumn", 0).Style.BackColor)
+        form = OpenMainForm()
+        form.ipContextMenuStrip.Show(form.storedIPDataGridView, New Point(5, 30))
+        Assert.Equal("Host = (no DNS info)", form.InfoToolStripMenuItem.Text)
+        form.ResendToolStripMenuItem.PerformClick()
     End Sub
 
 End Class
