@@ -75,26 +75,17 @@ Public Class PingUtilitiesFormTests
 
     <Fact>
     Public Sub PingAllColoursEachStoredAddressAndWritesItsStatus()
-        Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2")
+        Dim form As pingUtilitiesForm = OpenMainForm("127.0.0.1", "127.0.0.2", "nosuchhost.invalid")
         form.mainTabControl.SelectedTab = form.TabPage4
         Application.DoEvents()
         form.storedIPPingButton.PerformClick()
-        WaitFor(Function() CountOf(form.txtStoredPingStatus.Text, "Status = Success") = 2)
+        WaitFor(Function() CountOf(form.txtStoredPingStatus.Text, "Status = ") = 3)
         Assert.Equal(2, CountOf(form.txtStoredPingStatus.Text, "Status = Success"))
         Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 0).Style.BackColor)
         Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 1).Style.BackColor)
-    End Sub
-
-    <Fact>
-    Public Sub PingAllShowsAStoredHostThatDoesNotResolveAsFailed()
-        Dim form As pingUtilitiesForm = OpenMainForm("nosuchhost.invalid", "127.0.0.1")
-        form.mainTabControl.SelectedTab = form.TabPage4
-        Application.DoEvents()
-        form.storedIPPingButton.PerformClick()
-        WaitFor(Function() CountOf(form.txtStoredPingStatus.Text, "Status = ") = 2)
+        ' A stored host name that does not resolve is shown as failed.
         Assert.Equal(1, CountOf(form.txtStoredPingStatus.Text, "Status = Failed"))
-        Assert.Equal(Color.Tomato, form.storedIPDataGridView.Item("ipColumn", 0).Style.BackColor)
-        Assert.Equal(Color.Green, form.storedIPDataGridView.Item("ipColumn", 1).Style.BackColor)
+        Assert.Equal(Color.Tomato, form.storedIPDataGridView.Item("ipColumn", 2).Style.BackColor)
     End Sub
 
     <Fact>
