@@ -38,8 +38,6 @@ Public Class optionsForm
 
     Private Sub optionsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Const TRUE_VALUE As Boolean = True
-
         'Fill the typed dataset with data from the table. We will not display this dataset on ths form.
         'This action preps the dataset and pingdb dataset for display on the stored ips edit form.
         'Do this here because this is where we first use the dataset.
@@ -55,10 +53,9 @@ Public Class optionsForm
 
         Select Case My.Settings.multiPingRangeRepeatClear
             Case False
-                ' 0 is CheckState.Unchecked and 1 is CheckState.Checked.
-                multiPingRangeRepeatClearCheckBox.CheckState = 0
-            Case TRUE_VALUE
-                multiPingRangeRepeatClearCheckBox.CheckState = 1
+                multiPingRangeRepeatClearCheckBox.CheckState = CheckState.Unchecked
+            Case True
+                multiPingRangeRepeatClearCheckBox.CheckState = CheckState.Checked
         End Select
 
         storedIPTimeoutTextbox.Text = My.Settings.storedIPTimeout.ToString
