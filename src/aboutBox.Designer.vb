@@ -18,7 +18,7 @@ Partial NotInheritable Class aboutBox
     Friend WithEvents LabelProductName As System.Windows.Forms.Label
     Friend WithEvents LabelVersion As System.Windows.Forms.Label
     Friend WithEvents LabelCompanyName As System.Windows.Forms.Label
-    Friend WithEvents aboutPingForm As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxDescription As System.Windows.Forms.TextBox
     Friend WithEvents OKButton As System.Windows.Forms.Button
     Friend WithEvents LabelCopyright As System.Windows.Forms.Label
 
@@ -33,7 +33,7 @@ Partial NotInheritable Class aboutBox
         Me.LabelVersion = New System.Windows.Forms.Label()
         Me.LabelCopyright = New System.Windows.Forms.Label()
         Me.LabelCompanyName = New System.Windows.Forms.Label()
-        Me.aboutPingForm = New System.Windows.Forms.TextBox()
+        Me.TextBoxDescription = New System.Windows.Forms.TextBox()
         Me.OKButton = New System.Windows.Forms.Button()
         Me.TableLayoutPanel.SuspendLayout()
         Me.SuspendLayout()
@@ -47,7 +47,7 @@ Partial NotInheritable Class aboutBox
         Me.TableLayoutPanel.Controls.Add(Me.LabelVersion, 1, 1)
         Me.TableLayoutPanel.Controls.Add(Me.LabelCopyright, 1, 2)
         Me.TableLayoutPanel.Controls.Add(Me.LabelCompanyName, 1, 3)
-        Me.TableLayoutPanel.Controls.Add(Me.aboutPingForm, 1, 4)
+        Me.TableLayoutPanel.Controls.Add(Me.TextBoxDescription, 1, 4)
         Me.TableLayoutPanel.Controls.Add(Me.OKButton, 1, 5)
         Me.TableLayoutPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel.Location = New System.Drawing.Point(12, 11)
@@ -111,19 +111,19 @@ Partial NotInheritable Class aboutBox
         Me.LabelCompanyName.Text = "Company Name"
         Me.LabelCompanyName.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'aboutPingForm
+        'TextBoxDescription
         '
-        Me.aboutPingForm.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.aboutPingForm.Location = New System.Drawing.Point(45, 128)
-        Me.aboutPingForm.Margin = New System.Windows.Forms.Padding(8, 4, 4, 4)
-        Me.aboutPingForm.Multiline = True
-        Me.aboutPingForm.Name = "aboutPingForm"
-        Me.aboutPingForm.ReadOnly = True
-        Me.aboutPingForm.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.aboutPingForm.Size = New System.Drawing.Size(479, 151)
-        Me.aboutPingForm.TabIndex = 0
-        Me.aboutPingForm.TabStop = False
-        Me.aboutPingForm.Text = resources.GetString("aboutPingForm.Text")
+        Me.TextBoxDescription.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TextBoxDescription.Location = New System.Drawing.Point(45, 128)
+        Me.TextBoxDescription.Margin = New System.Windows.Forms.Padding(8, 4, 4, 4)
+        Me.TextBoxDescription.Multiline = True
+        Me.TextBoxDescription.Name = "TextBoxDescription"
+        Me.TextBoxDescription.ReadOnly = True
+        Me.TextBoxDescription.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBoxDescription.Size = New System.Drawing.Size(479, 151)
+        Me.TextBoxDescription.TabIndex = 0
+        Me.TextBoxDescription.TabStop = False
+        Me.TextBoxDescription.Text = resources.GetString("TextBoxDescription.Text")
         '
         'OKButton
         '

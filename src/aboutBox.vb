@@ -18,7 +18,7 @@ Public NotInheritable Class aboutBox
         Me.LabelCopyright.Text = My.Application.Info.Copyright
         Me.LabelCompanyName.Text = My.Application.Info.CompanyName
         ' Replaces the designer's resource text.
-        Me.aboutPingForm.Text = My.Application.Info.Description
+        Me.TextBoxDescription.Text = My.Application.Info.Description
     End Sub
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
